@@ -64,6 +64,6 @@ Friend Class DetectForm
         End If
         MainForm.DetectOK = True
         MainForm.DeviceIndex = i
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

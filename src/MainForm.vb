@@ -9,7 +9,7 @@ Partial Friend Class MainForm
     ''' Starts at UInteger.MaxValue rather than zero, so the starting value can never be confused
     ''' with index 0.
     ''' </summary>
-    Dim DeviceIndex As UInteger = UInteger.MaxValue
+    Friend DeviceIndex As UInteger = UInteger.MaxValue
     ''' <summary>
     ''' VB gives the upper bound, not the count, so this array holds six bytes, indices 0 through 5.
     ''' </summary>
