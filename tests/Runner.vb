@@ -31,7 +31,7 @@ Module Runner
                 Catch e As Exception
                     Failure = e
                 End Try
-                If Detect IsNot Nothing AndAlso Detect.Visible AndAlso DialogDone Then Detect.Close()
+                If Detect IsNot Nothing AndAlso Detect.Visible Then Detect.Close()
                 If Opened Then Main.Close()
                 ' Mono leaves a disabled window open on Close: end its loop all the same.
                 If Opened AndAlso Main.Visible Then Application.ExitThread()
