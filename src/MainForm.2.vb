@@ -21,6 +21,7 @@ Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As
             Me.Close()
 			Exit Sub
 		End If
+		DIO_Configure(DeviceIndex, 0, Direction, DIOData(0)) 'Config the chosen device's ports too
 	End If
 	DoUpdate = True
 	' Polling starts only once a device has answered.

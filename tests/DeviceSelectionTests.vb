@@ -21,6 +21,25 @@ Public Class DeviceSelectionTests
     End Sub
 
     <Fact>
+    Public Sub GoSetsTheChosenDeviceUpAsTheStartDoes()
+        ' An earlier run leaves port 0 of slot 1 an output with bit 0 low.
+        Run(",8002", Nothing,
+            Sub(Form)
+                Form.OutButton(0).CheckState = CheckState.Checked
+                Raise(Form.LevelImage(0), "OnClick")
+            End Sub)
+        Run("8001,8002", Nothing,
+            Sub(Form)
+                Tick(Form)
+                Assert.Equal(New String("1"c, 48), Levels(Form))
+            End Sub,
+            Sub(Dialog)
+                Dialog.DeviceList.SelectedIndex = 1
+                Dialog.GoButton.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GoWithoutACompatibleDeviceDoesNothingAndClosingTheDialogEndsTheProgram()
         Dim Main As Global.Samp.MainForm = Nothing
         Assert.False(Run("", Nothing, Nothing,
