@@ -1,8 +1,16 @@
 Public Class DeviceSelectionTests
     <Fact>
-    Public Sub GoOnACompatibleRowOpensTheMainWindowOnThatDevice()
+    Public Sub GoOnACompatibleRowOpensTheMainWindowOnThatDeviceSetUpAsAtStart()
+        ' An earlier run leaves port 0 of slot 1 an output with bit 0 low.
+        Run(",8002", Nothing,
+            Sub(Form)
+                Form.OutButton(0).CheckState = CheckState.Checked
+                Raise(Form.LevelImage(0), "OnClick")
+            End Sub)
         Assert.True(Run("8001,8002", Nothing,
             Sub(Form)
+                Tick(Form)
+                Assert.Equal(New String("1"c, 48), Levels(Form))
                 Assert.True(Form.Enabled)
                 Assert.True(Form.DetectOK)
                 Assert.Equal(1UI, Form.DeviceIndex)
@@ -18,25 +26,6 @@ Public Class DeviceSelectionTests
                 Dialog.DeviceList.SelectedIndex = 1
                 Dialog.GoButton.PerformClick()
             End Sub))
-    End Sub
-
-    <Fact>
-    Public Sub GoSetsTheChosenDeviceUpAsTheStartDoes()
-        ' An earlier run leaves port 0 of slot 1 an output with bit 0 low.
-        Run(",8002", Nothing,
-            Sub(Form)
-                Form.OutButton(0).CheckState = CheckState.Checked
-                Raise(Form.LevelImage(0), "OnClick")
-            End Sub)
-        Run("8001,8002", Nothing,
-            Sub(Form)
-                Tick(Form)
-                Assert.Equal(New String("1"c, 48), Levels(Form))
-            End Sub,
-            Sub(Dialog)
-                Dialog.DeviceList.SelectedIndex = 1
-                Dialog.GoButton.PerformClick()
-            End Sub)
     End Sub
 
     <Fact>
