@@ -9,12 +9,12 @@ Friend Class DetectForm
 	Private Sub DetectButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles DetectButton.Click
 		Dim i, DeviceMask, PID As Integer
 		Dim DeviceName As String
-        Dim DeviceCount As Boolean
+        Dim AnyDeviceOK As Boolean
 		Dim DeviceIndex As Short
 		
 		DeviceList.Items.Clear()
 		DeviceMask = AIOUSB.GetDevices
-		DeviceCount = False
+		AnyDeviceOK = False
 		For DeviceIndex = 0 To 7
 			DeviceOK(DeviceIndex) = False
 			
@@ -33,7 +33,7 @@ Friend Class DetectForm
 				' is it of the right DeviceID?
 				If PID = &H8002 Then
 					DeviceOK(DeviceIndex) = True
-					DeviceCount = True
+					AnyDeviceOK = True
 				Else
 					DeviceName = DeviceName & " <not for this sample>"
 				End If
@@ -42,7 +42,7 @@ Friend Class DetectForm
 			End If
             DeviceList.Items.Add(Str(DeviceIndex) & ": " & DeviceName)
 		Next 
-		If DeviceCount Then
+		If AnyDeviceOK Then
 			StatusMemo.Text = "Select the device you want to work with and click Go."
 		Else
 			StatusMemo.Text = "No compatible devices found; your device may not be installed, or may not be installed properly. Click Redetect to check again."
