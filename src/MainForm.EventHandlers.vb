@@ -15,7 +15,7 @@ Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As
 
 	Direction = 0 'Config the Ports
     Status = DIO_Configure(DeviceIndex, 0, Direction, DIOData(0))
-    If Status <> 0 Then 'Make Sure It Worked
+    If Status <> ERROR_SUCCESS Then 'Make Sure It Worked
         DetectForm.ShowDialog()
         If Not DetectOK Then
             Me.Close()
@@ -47,7 +47,6 @@ Private Sub LevelImage_Click(ByVal eventSender As System.Object, ByVal eventArgs
 End Sub
 
 Private Sub OutButton_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles _OutButton_5.CheckStateChanged, _OutButton_4.CheckStateChanged, _OutButton_3.CheckStateChanged, _OutButton_2.CheckStateChanged, _OutButton_1.CheckStateChanged, _OutButton_0.CheckStateChanged
-	Dim Index As Short = eventSender.Tag
 	Dim I As Short, Direction As Short
 	Direction = 0
     For I = 0 To 5
@@ -85,9 +84,9 @@ Private Sub ReadTime_Tick(ByVal eventSender As System.Object, ByVal eventArgs As
         For K = 0 To 7
             If UseData(I) And Round(2 ^ K) Then
                 If DIOData(I) And Round(2 ^ K) Then
-                    LevelImage(CInt((I * 8) + K)).Image = HighLevel.Image
+                    LevelImage((I * 8) + K).Image = HighLevel.Image
                 Else
-                    LevelImage(CInt((I * 8) + K)).Image = LowLevel.Image
+                    LevelImage((I * 8) + K).Image = LowLevel.Image
                 End If
             End If
         Next K
