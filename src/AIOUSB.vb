@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 ''' <summary>
 ''' The driver's calls that this program makes. DeviceIndex is a slot number (0 to 31), or
-''' &HFFFFFFFD for the only device present. Each call returns 0 when it worked.
+''' &HFFFFFFFD for the only device present. Each call but GetDevices returns 0 when it worked.
 ''' </summary>
 Module AIOUSB
     ''' <summary>Returns the mask of the slots that hold a device: bit n set for slot n.</summary>
